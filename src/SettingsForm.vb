@@ -21,7 +21,9 @@ Public Class SettingsForm
 
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' Hides instead of closing, so the instance is reused and Load does not run again;
-        ' reopening shows what the boxes last held, not the saved settings.
+        ' the boxes go back to the saved settings, so reopening shows those.
+        txtBcastDelay.Text = My.Settings.usrBroadcastDelay
+        txtRemotePort.Text = My.Settings.usrBroadcastPort
         Me.Hide()
     End Sub
 
@@ -40,8 +42,14 @@ Public Class SettingsForm
     End Sub
 
     Private Sub cmbHostAddress_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbHostAddress.SelectedIndexChanged
-        ' SelectedIndex is -1 when the selection is cleared, and that value is passed on too.
-        Form1.setThisInfo(cmbHostAddress.SelectedIndex)
+        ' SelectedIndex is -1 when the selection is cleared: then the figures are emptied instead.
+        If cmbHostAddress.SelectedIndex < 0 Then
+            For Each box In TabPage2.Controls.OfType(Of System.Windows.Forms.TextBox)()
+                box.Text = ""
+            Next
+        Else
+            Form1.setThisInfo(cmbHostAddress.SelectedIndex)
+        End If
     End Sub
 
 End Class
