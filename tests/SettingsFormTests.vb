@@ -1,5 +1,6 @@
 ' The jobs of WideAwake, through the program's own default instances and My.Settings.
-' One class, so that its tests run one after another on the same default instances.
+' One class, so that its tests run one after another and never race on the default instances,
+' which Dispose drops after each test.
 Public Class SettingsFormTests
     Implements IDisposable
 
