@@ -3,7 +3,7 @@ Public Class Form1
     ' This machine's temp folder, shown on the Settings dialog's Help tab.
     Public myTmpPath As String = System.IO.Path.GetTempPath
 
-    ' This machine's IPv4 addresses and their subnet masks, in the order of SettingsForm.cmbHostAddress.
+    ' This machine's IPv4 addresses and their subnet masks; SettingsForm lists them in this order.
     Public myHostAddresses As New List(Of System.Net.IPAddress)
     Public myHostMasks As New List(Of System.Net.IPAddress)
 
@@ -13,7 +13,6 @@ Public Class Form1
                 If unicast.Address.AddressFamily = System.Net.Sockets.AddressFamily.InterNetwork Then
                     myHostAddresses.Add(unicast.Address)
                     myHostMasks.Add(unicast.IPv4Mask)
-                    SettingsForm.cmbHostAddress.Items.Add(unicast.Address.ToString)
                 End If
             Next
         Next

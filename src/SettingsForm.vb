@@ -6,6 +6,9 @@ Public Class SettingsForm
 
         txtBcastDelay.Text = My.Settings.usrBroadcastDelay
         txtRemotePort.Text = My.Settings.usrBroadcastPort
+        For Each address In Form1.myHostAddresses
+            cmbHostAddress.Items.Add(address.ToString)
+        Next
 
         lblSupport.Text = "http://www.supportsite.example"
 

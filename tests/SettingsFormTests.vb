@@ -66,6 +66,7 @@ Public Class SettingsFormTests
 
     <Fact>
     Public Sub NetworkTabShowsTheFiguresOfLoopbackAndEmptiesThemWhenTheSelectionIsCleared()
+        OpenSettings().Close()
         Dim dialog = OpenSettings()
         dialog.cmbHostAddress.SelectedItem = "127.0.0.1"
         Assert.Equal(Environment.MachineName, dialog.txtHostName.Text)
