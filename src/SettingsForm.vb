@@ -22,7 +22,7 @@ Public Class SettingsForm
 
     End Sub
 
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
+    Private Sub cmdCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdCancel.Click
         ' Hides instead of closing, so the instance is reused and Load does not run again;
         ' the boxes go back to the saved settings, so reopening shows those.
         txtBcastDelay.Text = My.Settings.usrBroadcastDelay
