@@ -2,8 +2,6 @@ Public Class SettingsForm
 
     Private Sub frmSettings_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Dim OSver As String = My.Computer.Info.OSVersion.ToString
-
         txtBcastDelay.Text = My.Settings.usrBroadcastDelay
         txtRemotePort.Text = My.Settings.usrBroadcastPort
         For Each address In Form1.myHostAddresses
@@ -16,7 +14,7 @@ Public Class SettingsForm
         + "." + My.Application.Info.Version.Minor.ToString _
         + "." + My.Application.Info.Version.Build.ToString _
         + "." + My.Application.Info.Version.Revision.ToString + vbCrLf _
-        + "Windows Version: " + OSver + vbCrLf _
+        + "Windows Version: " + My.Computer.Info.OSVersion + vbCrLf _
         + "Copyright 2006-2010 Sample Author/Sample Company. All rights reserved." + vbCrLf
         txtInfo.Text = txtInfo.Text + "Tmp Path: " + Form1.myTmpPath
 
